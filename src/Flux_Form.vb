@@ -269,7 +269,7 @@ Public Class FLux_Form
                     ' Closing resets the open icon on every strip, since all of them share the one
                     ' Flux_Windows. The path is resolved against the current directory, and
                     ' FromFile throws if the file is missing.
-                    OneForm.PictureBox3.Image = Drawing.Image.FromFile("images\Flux_ouvrir.png")
+                    OneForm.PictureBox3.Image = Drawing.Image.FromFile("images/Flux_ouvrir.png")
                 End If
             Next
 
@@ -278,7 +278,7 @@ Public Class FLux_Form
             flag_ouverture = 0
         Else
             If (flag_ouverture = 0) Then
-                PictureBox3.Image = Drawing.Image.FromFile("images\Flux_reduire.png")
+                PictureBox3.Image = Drawing.Image.FromFile("images/Flux_reduire.png")
                 ToolTip1.SetToolTip(Me.PictureBox3, "Fermer les Flux")
 
                 Flux_Form_Taille = Me.Width
@@ -318,7 +318,7 @@ Public Class FLux_Form
             For Each OneForm As FLux_Form In Principal.listeForms
 
                 If Not IsNothing(OneForm) Then
-                    OneForm.PictureBox3.Image = Drawing.Image.FromFile("images\Flux_ouvrir.png")
+                    OneForm.PictureBox3.Image = Drawing.Image.FromFile("images/Flux_ouvrir.png")
                 End If
             Next
 
@@ -327,7 +327,7 @@ Public Class FLux_Form
             flag_ouverture = 0
         Else
             If (flag_ouverture = 0) Then
-                PictureBox3.Image = Drawing.Image.FromFile("images\Flux_reduire.png")
+                PictureBox3.Image = Drawing.Image.FromFile("images/Flux_reduire.png")
                 ToolTip1.SetToolTip(Me.PictureBox3, "Fermer les Flux")
 
                 Flux_Form_Taille = Me.Width
@@ -362,7 +362,7 @@ Public Class FLux_Form
             For Each OneForm As FLux_Form In Principal.listeForms
 
                 If Not IsNothing(OneForm) Then
-                    OneForm.PictureBox3.Image = Drawing.Image.FromFile("images\Flux_ouvrir.png")
+                    OneForm.PictureBox3.Image = Drawing.Image.FromFile("images/Flux_ouvrir.png")
                 End If
             Next
             ToolTip1.SetToolTip(Me.PictureBox3, "Voir les Flux")
@@ -370,7 +370,7 @@ Public Class FLux_Form
             flag_ouverture = 0
         Else
             If (flag_ouverture = 0) Then
-                PictureBox3.Image = Drawing.Image.FromFile("images\Flux_reduire.png")
+                PictureBox3.Image = Drawing.Image.FromFile("images/Flux_reduire.png")
                 ToolTip1.SetToolTip(Me.PictureBox3, "Fermer les Flux")
 
                 Flux_Form_Taille = Me.Width
@@ -405,7 +405,7 @@ Public Class FLux_Form
             For Each OneForm As FLux_Form In Principal.listeForms
 
                 If Not IsNothing(OneForm) Then
-                    OneForm.PictureBox3.Image = Drawing.Image.FromFile("images\Flux_ouvrir.png")
+                    OneForm.PictureBox3.Image = Drawing.Image.FromFile("images/Flux_ouvrir.png")
                 End If
             Next
             ToolTip1.SetToolTip(Me.PictureBox3, "Voir les Flux")
@@ -413,7 +413,7 @@ Public Class FLux_Form
             flag_ouverture = 0
         Else
             If (flag_ouverture = 0) Then
-                PictureBox3.Image = Drawing.Image.FromFile("images\Flux_reduire.png")
+                PictureBox3.Image = Drawing.Image.FromFile("images/Flux_reduire.png")
                 ToolTip1.SetToolTip(Me.PictureBox3, "Fermer les Flux")
 
                 Flux_Form_Taille = Me.Width

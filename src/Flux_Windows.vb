@@ -99,7 +99,7 @@ Public Class Flux_Windows
         ' Image.FromFile resolves the path from the working directory and throws if the file is
         ' missing.
         If Flux_Form_Taille <= 37 Then
-            PictureBox3.Image = Image.FromFile("images\Flux_reduire.png")
+            PictureBox3.Image = Image.FromFile("images/Flux_reduire.png")
             PictureBox3.Visible = True
             Panel1.Visible = True
         Else
@@ -155,7 +155,7 @@ Public Class Flux_Windows
         ' before this window closes.
         For Each form As FLux_Form In Principal.listeForms
             If Not IsNothing(form) Then
-                form.PictureBox3.Image = Image.FromFile("images\Flux_ouvrir.png")
+                form.PictureBox3.Image = Image.FromFile("images/Flux_ouvrir.png")
             End If
         Next
         Me.Close()

@@ -75,10 +75,8 @@ Public Class Principal
 
         ' Pixels painted exactly in this colour are drawn see-through.
         Me.TransparencyKey = Color.FromArgb(255, 220, 33, 55)
-        ' Adding an MdiClient to Controls turns this form into an MDI container, which must happen
-        ' before any panel sets MdiParent to this form.
-        Dim newclient As New MdiClient()
-        Me.Controls.Add(newclient)
+        ' This form must be an MDI container before any panel sets MdiParent to it.
+        Me.IsMdiContainer = True
         Public_Variables.j = 0
         ' The shared counter j is the loop variable, so it holds cpt_flux after the loop, or 0
         ' when there are no feeds.
@@ -88,7 +86,7 @@ Public Class Principal
             Fluxform.PictureBox1.Height = 20
             ' The relative path is resolved against the current working directory; a missing image
             ' makes FromFile throw.
-            Fluxform.PictureBox1.Image = System.Drawing.Image.FromFile("images\rss_20.png")
+            Fluxform.PictureBox1.Image = System.Drawing.Image.FromFile("images/rss_20.png")
             Fluxform.PictureBox1.Left = 3
             Fluxform.PictureBox1.Top = 2
             ' Str adds a leading space to positive numbers, so the first panel reads "Flux 1".
