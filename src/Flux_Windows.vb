@@ -108,6 +108,8 @@ Public Class Flux_Windows
         End If
 
         RssReader = New RSS.RssReader()
+        ' Strip "Flux k" is listeForms(k + 1); its address is line k of the feed file, in data(k - 1).
+        RssReader.Read(data(Array.IndexOf(Principal.listeForms, choix_flux_a_afficher.FindForm()) - 2))
     End Sub
 
     ''' <summary>

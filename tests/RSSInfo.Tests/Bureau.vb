@@ -1,11 +1,14 @@
 ''' <summary>
 ''' Runs a test as the program runs: in a working folder of its own holding the settings, the
-''' feed list and the images, on a thread of its own, so that the forms' default instances are new.
+''' feed list and the images, with the forms' default instances new.
 ''' </summary>
 Module Bureau
 
 	Public Const Parametres As String = "parametres/parametres_principal.fic"
 	Public Const Flux As String = "flux/flux.fic"
+
+	Private ReadOnly travaux As New Concurrent.BlockingCollection(Of Action)
+	Private fil As Threading.Thread
 
 	Sub Lancer(ByVal fluxFic As String, ByVal corps As Action, Optional ByVal parametresFic As String = "1" & vbCrLf & "40" & vbCrLf & "60" & vbCrLf)
 		Dim dossier As String = IO.Path.Combine(IO.Path.GetTempPath(), "rssinfo-" & Guid.NewGuid().ToString("N"))
@@ -18,32 +21,65 @@ Module Bureau
 		For Each image As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images"))
 			IO.File.Copy(image, IO.Path.Combine(images, IO.Path.GetFileName(image)))
 		Next
-		Dim avant As String = Environment.CurrentDirectory
 		Dim erreur As Exception = Nothing
-		Dim fil As New Threading.Thread(
+		Executer(
 			Sub()
+				Dim avant As String = Environment.CurrentDirectory
 				Try
 					Environment.CurrentDirectory = dossier
 					corps()
 				Catch ex As Exception
 					erreur = ex
 				Finally
+					' Back to the state of a program that has not started yet.
+					Formes.Principal = Nothing
+					Formes.FLux_Form = Nothing
+					Formes.Flux_Windows = Nothing
+					Formes.Flux_Ajout = Nothing
+					Formes.Parametres = Nothing
 					For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
 						f.Dispose()
 					Next
 					FileClose()
+					RSS_Info.Public_Variables.flag_ouverture = 0
+					RSS_Info.Public_Variables.tout = Nothing
 					Environment.CurrentDirectory = avant
 				End Try
 			End Sub)
-		fil.SetApartmentState(Threading.ApartmentState.STA)
-		fil.Start()
-		fil.Join()
 		If erreur IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erreur).Throw()
 	End Sub
 
+	''' <summary>
+	''' Runs corps on the one thread that shows forms: under Mono, what another thread posts to the
+	''' forms goes to the first thread that made one.
+	''' </summary>
+	Private Sub Executer(ByVal corps As Action)
+		If fil Is Nothing Then
+			fil = New Threading.Thread(
+				Sub()
+					For Each travail As Action In travaux.GetConsumingEnumerable()
+						travail()
+					Next
+				End Sub)
+			fil.IsBackground = True
+			fil.SetApartmentState(Threading.ApartmentState.STA)
+			fil.Start()
+		End If
+		Dim fini As New Threading.ManualResetEventSlim()
+		travaux.Add(
+			Sub()
+				Try
+					corps()
+				Finally
+					fini.Set()
+				End Try
+			End Sub)
+		fini.Wait()
+	End Sub
+
 	''' <summary>Lets the forms handle their messages until the condition holds, 10 s at most.</summary>
-	Function Attendre(ByVal condition As Func(Of Boolean)) As Boolean
-		Dim fin As Date = Now.AddSeconds(10)
+	Function Attendre(ByVal condition As Func(Of Boolean), Optional ByVal secondes As Double = 10) As Boolean
+		Dim fin As Date = Now.AddSeconds(secondes)
 		Do Until condition()
 			If Now > fin Then Return False
 			Application.DoEvents()
@@ -52,7 +88,7 @@ Module Bureau
 		Return True
 	End Function
 
-	''' <summary>The program's forms, as its own code names them on this thread.</summary>
+	''' <summary>The program's forms, as its own code names them.</summary>
 	Function Formes() As RSS_Info.My.MyProject.MyForms
 		Return RSS_Info.My.MyProject.Forms
 	End Function
