@@ -28,6 +28,7 @@ Public Class Flux_Ajout
             ' Any failure or error status raises WebException; past this point the address
             ' answered.
             objResponse = objRequest.GetResponse
+            objResponse.Close()
         Catch ex As System.Net.WebException
             MessageBox.Show("Erreur:" & vbLf & "Ce lien RSS n'est pas Valide ou ne fonctionne pas..." & vbLf & vbLf & "- Veuillez recommencer...")
             text_url_flux.Text = ""
@@ -49,6 +50,7 @@ Public Class Flux_Ajout
         ' cpt_a ends at the last index: 3 lines give cpt_a = 2 and cpt_flux = 3.
         cpt_flux = cpt_a + 1
         v_Taviable = ""
+        tout = ""
         For cpt_a = 0 To cpt_flux - 1
             v_Taviable = data(cpt_a).ToString
             tout = tout & v_Taviable.ToString & vbCrLf

@@ -1,6 +1,6 @@
 Public Class Flux_Windows
     'DIMENSIONNEMENT DE LA FORM'''''''''''''''''''''''''''''''''''''''''''''''''''''''
-    Private Sub Flux_Windows_Load(sender As Object, e As EventArgs)
+    Private Sub Flux_Windows_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ToolTip1.SetToolTip(rightB, "Agrandir/Réduire Horizontalement")
         ToolTip1.SetToolTip(DownB, "Agrandir/Réduire Verticalement")
         ToolTip1.SetToolTip(ObliqueB, "Diminuer la Fenêtre")
@@ -160,6 +160,7 @@ Public Class Flux_Windows
                 form.PictureBox3.Image = Image.FromFile("images/Flux_ouvrir.png")
             End If
         Next
+        flag_ouverture = 0
         Me.Close()
     End Sub
 End Class

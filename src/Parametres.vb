@@ -12,6 +12,7 @@ Public Class Parametres
     Private Sub Parametres_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' File number 1 must not already be open when this runs. FileOpen fails if the number is
         ' in use, so every FileOpen here is paired with FileClose(1).
+        j = 0
         FileOpen(1, chemin_para_princ, OpenMode.Input)
         While Not EOF(1)
             j = j + 1

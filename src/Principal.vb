@@ -179,7 +179,7 @@ Public Class Principal
     End Sub
 
     'Quitter le programme avec le menu RSS Info
-    Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterToolStripMenuItem.Click
         Close()
     End Sub
 
