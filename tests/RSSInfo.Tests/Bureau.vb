@@ -7,6 +7,9 @@ Module Bureau
 	Public Const Parametres As String = "parametres/parametres_principal.fic"
 	Public Const Flux As String = "flux/flux.fic"
 
+	''' <summary>How many message boxes the program showed in the running test.</summary>
+	Public Messages As Integer
+
 	Private ReadOnly travaux As New Concurrent.BlockingCollection(Of Action)
 	Private fil As Threading.Thread
 
@@ -25,12 +28,31 @@ Module Bureau
 		Executer(
 			Sub()
 				Dim avant As String = Environment.CurrentDirectory
+				' A message box is modal: it is counted, then closed, as its user would.
+				Dim fermeBoites As New Timer()
+				fermeBoites.Interval = 100
+				AddHandler fermeBoites.Tick,
+					Sub()
+						For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+							If f.GetType().Assembly Is GetType(Form).Assembly Then
+								Messages += 1
+								f.Close()
+							End If
+						Next
+					End Sub
+				Messages = 0
+				fermeBoites.Start()
+				' What the forms let escape, the program's user would see as an error.
+				Dim echappee As Threading.ThreadExceptionEventHandler = Sub(s, e) If erreur Is Nothing Then erreur = e.Exception
+				AddHandler Application.ThreadException, echappee
 				Try
 					Environment.CurrentDirectory = dossier
 					corps()
 				Catch ex As Exception
-					erreur = ex
+					If erreur Is Nothing Then erreur = ex
 				Finally
+					fermeBoites.Dispose()
+					RemoveHandler Application.ThreadException, echappee
 					' Back to the state of a program that has not started yet.
 					Formes.Principal = Nothing
 					Formes.FLux_Form = Nothing
@@ -40,7 +62,6 @@ Module Bureau
 					For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
 						f.Dispose()
 					Next
-					FileClose()
 					RSS_Info.Public_Variables.flag_ouverture = 0
 					RSS_Info.Public_Variables.tout = Nothing
 					Environment.CurrentDirectory = avant

@@ -38,6 +38,7 @@ Public Class FluxTests
 					Bureau.Cliquer(Formes.Principal.listeForms(3).TextBox1)
 					Assert.True(Bureau.Attendre(Function() titres().Length > 0))
 					Assert.Equal({"b1", "b2", "b3"}, titres())
+					Assert.Equal("Agrandir/Réduire Horizontalement", Formes.Flux_Windows.ToolTip1.GetToolTip(Formes.Flux_Windows.rightB))
 					Bureau.Cliquer(Formes.Principal.listeForms(3).TextBox1)
 					Bureau.Cliquer(Formes.Principal.listeForms(2).Label1)
 					Assert.True(Bureau.Attendre(Function() titres().Length > 0))
@@ -64,5 +65,20 @@ Public Class FluxTests
 					Next
 				End Sub)
 		End Using
+	End Sub
+
+	<Fact>
+	Public Sub Apres_la_fermeture_par_son_bouton_un_clic_sur_une_bande_ouvre_la_liste()
+		Bureau.Lancer("http://127.0.0.1/a" & vbCrLf,
+			Sub()
+				Formes.Principal.Show()
+				Bureau.Cliquer(Formes.Principal.listeForms(2).TextBox1)
+				Dim liste As RSS_Info.Flux_Windows = Formes.Flux_Windows
+				Assert.True(liste.Visible)
+				Bureau.Cliquer(liste.PictureBox3)
+				Assert.True(liste.IsDisposed)
+				Bureau.Cliquer(Formes.Principal.listeForms(2).TextBox1)
+				Assert.True(Formes.Flux_Windows.Visible)
+			End Sub)
 	End Sub
 End Class
