@@ -15,15 +15,15 @@ Public Class AjoutTests
 				Sub()
 					Formes.Principal.Show()
 					Ajouter(b)
-					Assert.Equal({a, b}, Bureau.Lignes(Bureau.Flux))
+					Assert.Equal({a, b}, IO.File.ReadAllLines(Bureau.Flux))
 					Ajouter(c)
-					Assert.Equal({a, b, c}, Bureau.Lignes(Bureau.Flux))
+					Assert.Equal({a, b, c}, IO.File.ReadAllLines(Bureau.Flux))
 					Formes.Principal.ParamétresToolStripMenuItem1.PerformClick()
 					Formes.Parametres.ComboBox1.Text = "Marron"
 					Formes.Parametres.Button2.PerformClick()
 					' The third address of one host in this run.
 					Ajouter(d)
-					Assert.Equal({a, b, c, d}, Bureau.Lignes(Bureau.Flux))
+					Assert.Equal({a, b, c, d}, IO.File.ReadAllLines(Bureau.Flux))
 					Assert.Equal(0, Bureau.Messages)
 				End Sub)
 		End Using
@@ -37,7 +37,7 @@ Public Class AjoutTests
 				Ajouter("")
 				Ajouter("ftp://127.0.0.1/b")
 				Assert.Equal(2, Bureau.Messages)
-				Assert.Equal({"http://127.0.0.1/a"}, Bureau.Lignes(Bureau.Flux))
+				Assert.Equal({"http://127.0.0.1/a"}, IO.File.ReadAllLines(Bureau.Flux))
 			End Sub)
 	End Sub
 End Class

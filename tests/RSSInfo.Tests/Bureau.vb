@@ -63,7 +63,6 @@ Module Bureau
 						f.Dispose()
 					Next
 					RSS_Info.Public_Variables.flag_ouverture = 0
-					RSS_Info.Public_Variables.tout = Nothing
 					Environment.CurrentDirectory = avant
 				End Try
 			End Sub)
@@ -118,8 +117,4 @@ Module Bureau
 	Sub Cliquer(ByVal controle As Control)
 		GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controle, {EventArgs.Empty})
 	End Sub
-
-	Function Lignes(ByVal fichier As String) As String()
-		Return IO.File.ReadAllLines(fichier)
-	End Function
 End Module

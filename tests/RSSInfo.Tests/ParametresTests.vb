@@ -7,10 +7,10 @@ Public Class ParametresTests
 				Formes.Principal.Show()
 				Formes.Principal.ParamétresToolStripMenuItem1.PerformClick()
 				Formes.Parametres.Button2.PerformClick()
-				Assert.Equal({"1", "40", "60"}, Bureau.Lignes(Bureau.Parametres))
+				Assert.Equal({"1", "40", "60"}, IO.File.ReadAllLines(Bureau.Parametres))
 				Formes.Parametres.ComboBox1.Text = "Vert Bleu"
 				Formes.Parametres.Button2.PerformClick()
-				Assert.Equal({"5", "40", "60"}, Bureau.Lignes(Bureau.Parametres))
+				Assert.Equal({"5", "40", "60"}, IO.File.ReadAllLines(Bureau.Parametres))
 				Assert.Equal(Color.Teal, Formes.Principal.BackColor)
 				Assert.Equal(Color.Teal, Formes.Principal.listeForms(2).BackColor)
 			End Sub)
