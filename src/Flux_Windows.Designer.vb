@@ -181,7 +181,6 @@ Partial Class Flux_Windows
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Flux_Windows"
-        Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.Text = "Flux_Windows"
         CType(Me.rightB, System.ComponentModel.ISupportInitialize).EndInit()

@@ -163,7 +163,6 @@ Partial Class Principal
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Principal"
-        Me.ShowIcon = False
         Me.ShowInTaskbar = False
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
