@@ -4,6 +4,8 @@ Public Class Flux_Windows
         ToolTip1.SetToolTip(rightB, "Agrandir/Réduire Horizontalement")
         ToolTip1.SetToolTip(DownB, "Agrandir/Réduire Verticalement")
         ToolTip1.SetToolTip(ObliqueB, "Diminuer la Fenêtre")
+        ' Under Mono the font scaling moves the grips again after Resize has placed them.
+        Form1_Resize(sender, e)
     End Sub
 
     Private Sub RightB_MouseMove(sender As Object, e As MouseEventArgs) Handles rightB.MouseMove
