@@ -44,11 +44,11 @@ Public Class FLux_Form
     End Sub
 
     ''' <summary>
-    ''' Declared without a type, so it is an Object and .X/.Y are bound late. It holds the negated
-    ''' click point, so adding it to the cursor's screen position gives the form's new top-left. For
-    ''' example, a click at (10,5) with the cursor at (300,200) puts the form at (290,195).
+    ''' Holds the negated click point, so adding it to the cursor's screen position gives the form's
+    ''' new top-left. For example, a click at (10,5) with the cursor at (300,200) puts the form at
+    ''' (290,195). Before any MouseDown it is (0,0).
     ''' </summary>
-    Dim mouse_offset 'Décalage de la souris permettant le déplacement de la Form
+    Dim mouse_offset As Point 'Décalage de la souris permettant le déplacement de la Form
     Public Property hwnd As Int64 ' Handle unique servent notamment pour le modif des Flux_Form
     Private Sub FLux_Form_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown 'Quand la souris est cliker il donne la position de la souris lors du click
 
