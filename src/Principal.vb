@@ -127,9 +127,9 @@ Public Class Principal
 
     'Gere le déplacement de la fenetre principale
     Private Sub Principal_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown, MenuStrip1.MouseDown
-        ' Stores the negated click point inside the control that was clicked, so adding it to the
-        ' cursor position keeps that point under the cursor while dragging.
-        mouse_offset = New Point(-e.X, -e.Y)
+        ' Stores the negated click point inside the form (the clicked control's place added), so
+        ' adding it to the cursor position keeps that point under the cursor while dragging.
+        mouse_offset = New Point(-e.X - sender.Left, -e.Y - sender.Top)
     End Sub
     ''' <summary>
     ''' Only a drag with the left button moves the window; mouse_offset is set by the MouseDown
