@@ -115,6 +115,27 @@ Module Bureau
 
 	''' <summary>A click on a control, as the mouse gives it.</summary>
 	Sub Cliquer(ByVal controle As Control)
-		GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controle, {EventArgs.Empty})
+		Lever(controle, "OnClick", EventArgs.Empty)
+	End Sub
+
+	''' <summary>
+	''' The pointer put on a point of the screen, then what the mouse gives the control there:
+	''' "Down", "Move" or "Up", with the left button held.
+	''' </summary>
+	Sub Souris(ByVal controle As Control, ByVal evenement As String, ByVal ecran As Point)
+		Cursor.Position = ecran
+		Dim ici As Point = controle.PointToClient(ecran)
+		Lever(controle, "OnMouse" & evenement, New MouseEventArgs(MouseButtons.Left, 1, ici.X, ici.Y, 0))
+	End Sub
+
+	''' <summary>A drag with the left button, from one point of the screen to another.</summary>
+	Sub Glisser(ByVal controle As Control, ByVal depart As Point, ByVal arrivee As Point)
+		Souris(controle, "Down", depart)
+		Souris(controle, "Move", arrivee)
+		Souris(controle, "Up", arrivee)
+	End Sub
+
+	Private Sub Lever(ByVal controle As Control, ByVal methode As String, ByVal e As EventArgs)
+		GetType(Control).GetMethod(methode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controle, {e})
 	End Sub
 End Module
