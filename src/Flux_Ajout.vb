@@ -22,14 +22,14 @@ Public Class Flux_Ajout
             Exit Sub
         End If
         Dim objRequest As System.Net.WebRequest
-        objRequest = System.Net.WebRequest.Create(text_url_flux.Text)
         Dim objResponse As System.Net.WebResponse
         Try
-            ' Any failure or error status raises WebException; past this point the address
-            ' answered.
+            ' A malformed address or an unknown scheme throws here, and any failure or error
+            ' status raises WebException below; past this point the address answered.
+            objRequest = System.Net.WebRequest.Create(text_url_flux.Text)
             objResponse = objRequest.GetResponse
             objResponse.Close()
-        Catch ex As System.Net.WebException
+        Catch ex As Exception
             MessageBox.Show("Erreur:" & vbLf & "Ce lien RSS n'est pas Valide ou ne fonctionne pas..." & vbLf & vbLf & "- Veuillez recommencer...")
             text_url_flux.Text = ""
             text_url_flux.Select(text_url_flux.Text.Length, 0)

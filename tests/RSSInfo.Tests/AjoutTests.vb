@@ -36,7 +36,8 @@ Public Class AjoutTests
 				Formes.Principal.Show()
 				Ajouter("")
 				Ajouter("ftp://127.0.0.1/b")
-				Assert.Equal(2, Bureau.Messages)
+				Ajouter("http//127.0.0.1/b")
+				Assert.Equal(3, Bureau.Messages)
 				Assert.Equal({"http://127.0.0.1/a"}, IO.File.ReadAllLines(Bureau.Flux))
 			End Sub)
 	End Sub
