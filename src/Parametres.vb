@@ -23,11 +23,12 @@ Public Class Parametres
 
     ''' <summary>
     ''' Applies the chosen theme and writes its number to the settings file. An empty selection
-    ''' returns at once, with nothing recoloured and nothing saved.
+    ''' returns at once, with nothing recoloured and nothing saved, and text that matches no theme
+    ''' name saves nothing.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Holds the theme number "1" to "8", in the same order as the combo box items. If the text
-        ' matches no theme name, it stays empty and an empty first line is saved.
+        ' matches no theme name, it stays empty.
         Dim a As String = ""
         ' The box can be typed into, so Text may hold any string. Only an exact match with one of
         ' the eight designer items selects a theme.
@@ -35,8 +36,8 @@ Public Class Parametres
             Exit Sub
         Else
             ' Principal, Flux_Windows and Flux_Ajout are recoloured only inside this loop. With no
-            ' non-Nothing entry in listeForms, none of them changes and a stays empty.
-            For Each o As FLux_Form In Principal.listeForms
+            ' strip on the bar, the unshown default Flux_Form stands in for one, so they still are.
+            For Each o As FLux_Form In If(nbr_form = 0, {Flux_Form}, Principal.listeForms)
                 If Not IsNothing(o) Then
                     ' Each theme uses a dark background colour and a lighter colour for the menu
                     ' items. For example, "Vert Bleu" gives a = "5", Teal backgrounds and
@@ -276,6 +277,7 @@ Public Class Parametres
                 End If
 
             Next
+            If a = "" Then Exit Sub
 
             j = 0
 

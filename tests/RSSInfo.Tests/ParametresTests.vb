@@ -14,6 +14,16 @@ Public Class ParametresTests
 				Assert.Equal(Color.Teal, Formes.Principal.BackColor)
 				Assert.Equal(Color.Teal, Formes.Principal.listeForms(2).BackColor)
 			End Sub)
+		' With no feed, so no strip, on the bar.
+		Bureau.Lancer("",
+			Sub()
+				Formes.Principal.Show()
+				Formes.Principal.ParamétresToolStripMenuItem1.PerformClick()
+				Formes.Parametres.ComboBox1.Text = "Vert Bleu"
+				Formes.Parametres.Button2.PerformClick()
+				Assert.Equal({"5", "40", "60"}, IO.File.ReadAllLines(Bureau.Parametres))
+				Assert.Equal(Color.Teal, Formes.Principal.BackColor)
+			End Sub)
 	End Sub
 
 	<Fact>
