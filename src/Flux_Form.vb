@@ -132,10 +132,6 @@ Public Class FLux_Form
                 End If
             End If
 
-            ' Reached only when no branch above ran Exit Sub. listeForms(2) must exist and be
-            ' non-Nothing here, or this line throws.
-            Principal.listeForms(2).Location = New Point(0, 100)
-
         End If
 
     End Sub
@@ -154,15 +150,15 @@ Public Class FLux_Form
     End Sub
 
     ''' <summary>
-    ''' The new width is the cursor's distance from Position_x, the main window's left edge, not
-    ''' from this strip's own left edge.
+    ''' The new width is the cursor's distance from this strip's own left edge, Position_x plus
+    ''' its X in the main window.
     ''' </summary>
     Private Sub RightB_MouseMove(sender As Object, e As MouseEventArgs) Handles rightB.MouseMove
 
         If (e.Button = MouseButtons.Left) Then
 
 
-            Me.Size = New Drawing.Size(MousePosition.X - Position_x, Me.Size.Height)
+            Me.Size = New Drawing.Size(MousePosition.X - Position_x - Me.Location.X, Me.Size.Height)
 
             ' Above 105 px everything is shown. At 105 or less, the move icon, open icon and menu
             ' are hidden, and under 37 the move icon comes back alone.
@@ -191,7 +187,7 @@ Public Class FLux_Form
                 PictureBox2.Visible = True
 
 
-                PictureBox2.Location = New Point(LargeurForm, 12)
+                PictureBox2.Location = New Point(175, 12)
             Else
                 ' In the middle range the icons follow the right edge. For example, at width 150:
                 ' PictureBox2 138, PictureBox3 113, Panel1 75, TextBox1 16.

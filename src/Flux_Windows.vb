@@ -58,6 +58,8 @@ Public Class Flux_Windows
             If (Me.Size.Width <= 185) Then
                 Me.Width = 185
                 lstItems.Width = 160
+                Panel1.Location = New System.Drawing.Point(124, 1)
+                PictureBox3.Location = New System.Drawing.Point(160, 5)
                 ObliqueB.Location = New System.Drawing.Point(175, (Me.Size.Height - 11))
             End If
             If (Me.Size.Height <= 45) Then

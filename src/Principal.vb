@@ -141,8 +141,6 @@ Public Class Principal
             Dim positionSouris As Point = MousePosition
             positionSouris.Offset(mouse_offset.X, mouse_offset.Y)
             Location = positionSouris
-            Public_Variables.Position_x = Me.Location.X
-            Public_Variables.Position_y = Me.Location.Y
             Dim largeurecran = Screen.PrimaryScreen.WorkingArea.Width
             Dim Hauteurecran = Screen.PrimaryScreen.WorkingArea.Height
 
@@ -152,7 +150,9 @@ Public Class Principal
                 Location = New Point(largeurecran - LargeurForm, Location.Y)
             ElseIf Me.Location.X < 0 Then
                 Location = New Point(0, Location.Y)
-            ElseIf Me.Location.Y < 0 Then
+            End If
+            'Limite pour la hauteur
+            If Me.Location.Y < 0 Then
                 Location = New Point(Location.X, 0)
             ElseIf Me.Location.Y + HauteurForm + HauteurForm > Hauteurecran - (HauteurForm * (Public_Variables.nbr_form - 1)) And ShowInTaskbar = False Then
                 Location = New Point(Location.X, Hauteurecran - (HauteurForm * (Public_Variables.nbr_form + 1)))
@@ -161,12 +161,15 @@ Public Class Principal
             Else
                 Location = New Point(Location.X, Location.Y) 'Position de la form principale (Ok)
 
-                ' The feed window follows the bar only when no limit was hit; it keeps its stored
-                ' offsets from the bar.
+                ' The feed window follows the bar only when no height limit was hit; it keeps its
+                ' stored offsets from the bar.
                 Flux_Windows.Location = New Point(
                 (Location.X + Public_Variables.position_flux_form_x),
                 (Location.Y + HauteurForm + Public_Variables.position_flux_form_y + 24))
             End If
+            ' Read once the limits are applied, so the strips and the list use the bar's real place.
+            Public_Variables.Position_x = Me.Location.X
+            Public_Variables.Position_y = Me.Location.Y
 
         End If
 

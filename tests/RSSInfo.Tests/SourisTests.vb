@@ -24,6 +24,13 @@ Public Class SourisTests
 				Bureau.Glisser(barre.PictureBox1, prise, prise + New Size(60, 30))
 				Assert.Equal(New Point(100, 90), barre.Location)
 				Assert.Equal(liste + New Size(60, 30), Formes.Flux_Windows.Location)
+				' Pushed past the top edge: the bar stops there, and the list reopens under its strip.
+				prise = barre.PictureBox1.PointToScreen(New Point(5, 5))
+				Bureau.Glisser(barre.PictureBox1, prise, New Point(prise.X, 0))
+				Assert.Equal(New Point(100, 0), barre.Location)
+				Bureau.Cliquer(barre.listeForms(2).TextBox1)
+				Bureau.Cliquer(barre.listeForms(2).TextBox1)
+				Assert.Equal(barre.Location + New Size(0, 49), Formes.Flux_Windows.Location)
 			End Sub)
 	End Sub
 
@@ -42,6 +49,15 @@ Public Class SourisTests
 				' The left button still held from a press elsewhere, as Mono may report it.
 				Bureau.Souris(Formes.Principal.listeForms(3), "Move", prise)
 				Assert.Equal(0, Formes.Principal.listeForms(3).Location.Y Mod 25)
+				' Made narrow, then dragged into the middle row: the others keep their rows.
+				Dim milieu As FLux_Form = Formes.Principal.listeForms(4)
+				prise = milieu.rightB.PointToScreen(New Point(1, 5))
+				Bureau.Glisser(milieu.rightB, prise, New Point(Formes.Principal.Left + 100, prise.Y))
+				prise = milieu.PointToScreen(New Point(30, 20))
+				Bureau.Glisser(milieu, prise, prise - New Size(0, 15))
+				Assert.InRange(milieu.Location.Y, 26, 49)
+				Assert.Equal(New Point(0, 0), bande.Location)
+				Assert.Equal(New Point(0, 50), Formes.Principal.listeForms(3).Location)
 			End Sub)
 	End Sub
 
@@ -62,6 +78,12 @@ Public Class SourisTests
 				Bureau.Cliquer(bande.PictureBox1)
 				Assert.True(Formes.Flux_Windows.PictureBox3.Visible)
 				Assert.True(Formes.Flux_Windows.Panel1.Visible)
+				' Moved 40 px right, its width is measured from its own left edge.
+				Dim depart As Point = bande.PointToScreen(New Point(30, 20))
+				Bureau.Glisser(bande, depart, depart + New Size(40, 0))
+				depart = bande.rightB.PointToScreen(New Point(1, 5))
+				Bureau.Glisser(bande.rightB, depart, New Point(barre.Left + 40 + 100, depart.Y))
+				Assert.Equal(92, bande.Width)
 			End Sub)
 	End Sub
 
