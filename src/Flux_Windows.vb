@@ -5,7 +5,7 @@ Public Class Flux_Windows
         ToolTip1.SetToolTip(DownB, "Agrandir/Réduire Verticalement")
         ToolTip1.SetToolTip(ObliqueB, "Diminuer la Fenêtre")
         ' Under Mono the font scaling moves the grips again after Resize has placed them.
-        Form1_Resize(sender, e)
+        Flux_Windows_Resize(sender, e)
     End Sub
 
     Private Sub RightB_MouseMove(sender As Object, e As MouseEventArgs) Handles rightB.MouseMove
@@ -70,7 +70,7 @@ Public Class Flux_Windows
         Flux_windows_height = Me.Height
         Flux_windows_width = Me.Width
     End Sub
-    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub Flux_Windows_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         ' Keeps the 2-pixel drag strips on the bottom and right edges after any resize, so they
         ' stay under the cursor.
         DownB.Location = New System.Drawing.Point(0, (Me.Size.Height - 2))
@@ -80,10 +80,10 @@ Public Class Flux_Windows
         Flux_windows_height = Me.Height
         Flux_windows_width = Me.Width
     End Sub
-    Private Sub FluxWindowsMouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub Flux_Windows_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
         Me.Show()
     End Sub
-    Private Sub meeLeave(sender As Object, e As EventArgs) Handles MyBase.MouseLeave
+    Private Sub Flux_Windows_MouseLeave(sender As Object, e As EventArgs) Handles MyBase.MouseLeave
     End Sub
     'FIN DIMENSIONNEMENT DE LA FORM''''''''''''''''''''''''''''''''''''''''''''''''''''''
 

@@ -430,10 +430,10 @@ Public Class Principal
     End Sub
 
     'Gestion ToolTip (du déplacement) de la fenetre principale 
-    Private Sub PictureBox1MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseMove
+    Private Sub PictureBox1_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseMove
         ToolTip1.SetToolTip(PictureBox1, "Déplacer")
     End Sub
-    Private Sub PictureBox1eLeave(sender As Object, e As EventArgs) Handles PictureBox1.MouseLeave
+    Private Sub PictureBox1_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox1.MouseLeave
 
     End Sub
 
