@@ -44,20 +44,17 @@ Public Class Flux_Ajout
         FileOpen(1, nom_fichier, OpenMode.Input)
         Do While Not EOF(1)
             cpt_a = cpt_a + 1
-            data(cpt_a) = LineInput(1).ToString
+            data(cpt_a) = LineInput(1)
         Loop
         FileClose(1)
         ' cpt_a ends at the last index: 3 lines give cpt_a = 2 and cpt_flux = 3.
         cpt_flux = cpt_a + 1
-        v_Taviable = ""
         tout = ""
         For cpt_a = 0 To cpt_flux - 1
-            v_Taviable = data(cpt_a).ToString
-            tout = tout & v_Taviable.ToString & vbCrLf
+            tout = tout & data(cpt_a) & vbCrLf
         Next
         '---- Prendre en charge du nouveau livre --> ecriture dans tout....
-        v_Taviable = text_url_flux.Text.ToString
-        tout = tout & v_Taviable & vbCrLf
+        tout = tout & text_url_flux.Text & vbCrLf
         '----- RE-ECRIRE-> [TOUT] dans le FICHIER --> Ecrasement complet
         FileOpen(1, nom_fichier, OpenMode.Output)
         ' Output mode empties the file first, so tout must carry every old line plus the new one.

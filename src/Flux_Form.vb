@@ -17,7 +17,7 @@ Public Class FLux_Form
         FileOpen(1, chemin_para_princ, OpenMode.Input) 'ouverture puis lecture du fichier
         Do While Not EOF(1) 'tant que la fin n'est pas atteinte
             jj = jj + 1
-            data_principal(jj) = LineInput(1).ToString() 'ecriture du tablleau de donnée 
+            data_principal(jj) = LineInput(1) 'ecriture du tablleau de donnée 
         Loop
         FileClose(1)
 
@@ -244,10 +244,6 @@ Public Class FLux_Form
     ''' one must be made to all four.
     ''' </summary>
     Private Sub TextBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.Click 'Click sur la variable
-        Dim nbr_controls As Integer = 0
-
-        nbr_controls = Controls.Count - 4 'recupére le nbr de controle présent sur la form, mais on soustrait le nbr d'objet qui ont pour mission de déroulé
-
         choix_flux_a_afficher = sender
 
         ' Reapplies the theme before the list window is shown, so Flux_Windows opens in the
@@ -300,10 +296,6 @@ Public Class FLux_Form
     End Sub
 
     Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.Click
-        Dim nbr_controls As Integer = 0
-
-        nbr_controls = Controls.Count - 4
-
         choix_flux_a_afficher = sender
 
         choix_couleur()
@@ -344,10 +336,6 @@ Public Class FLux_Form
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
-        Dim nbr_controls As Integer = 0
-
-        nbr_controls = Controls.Count - 4
-
         choix_flux_a_afficher = sender
 
         choix_couleur()
@@ -387,10 +375,6 @@ Public Class FLux_Form
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Dim nbr_controls As Integer = 0
-
-        nbr_controls = Controls.Count - 4
-
         choix_flux_a_afficher = sender
 
         choix_couleur()
@@ -458,7 +442,7 @@ Public Class FLux_Form
             ' data_principal must be large enough for every line in the file. Index 0 is never
             ' written. If the file is empty, the loop does not run and data_principal(1) keeps its
             ' previous value.
-            data_principal(jj) = LineInput(1).ToString() 'ecriture du tablleau de donnée 
+            data_principal(jj) = LineInput(1) 'ecriture du tablleau de donnée 
         Loop
         FileClose(1)
 

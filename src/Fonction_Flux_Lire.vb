@@ -15,7 +15,7 @@ Module Fonction_Flux_Lire
             FileOpen(1, NomFac, OpenMode.Input)
             Do While Not EOF(1)
                 cpt_b = cpt_b + 1
-                data(cpt_b) = LineInput(1).ToString
+                data(cpt_b) = LineInput(1)
             Loop
             FileClose(1)
             ' cpt_b starts at -1, so this is the last filled index of data, or -1 for an empty

@@ -16,7 +16,7 @@ Public Class Parametres
         FileOpen(1, chemin_para_princ, OpenMode.Input)
         While Not EOF(1)
             j = j + 1
-            data_principal(j) = LineInput(1).ToString
+            data_principal(j) = LineInput(1)
         End While
         FileClose(1)
     End Sub
@@ -285,19 +285,15 @@ Public Class Parametres
             'charge le data principal dans data_principal
             While Not EOF(1)
                 j = j + 1
-                data_principal(j) = LineInput(1).ToString
+                data_principal(j) = LineInput(1)
             End While
             FileClose(1)
 
-            Dim a1 As String = ""
             tout = ""
             'construit le nouveau tout à partir des données génériques et du data_principal
-            a1 = a
-            tout = tout + a1 + vbNewLine
-            a1 = data_principal(2)
-            tout = tout + a1 + vbNewLine
-            a1 = data_principal(3)
-            tout = tout + a1 + vbNewLine
+            tout = tout + a + vbNewLine
+            tout = tout + data_principal(2) + vbNewLine
+            tout = tout + data_principal(3) + vbNewLine
 
 
             ' OpenMode.Output truncates the file before writing. Print adds no line ending of its

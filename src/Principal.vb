@@ -45,7 +45,7 @@ Public Class Principal
         ' valid lines.
         Public_Variables.Principal_x = CType(Public_Variables.data_principal(2), Integer)
         Public_Variables.principal_y = CType(Public_Variables.data_principal(3), Integer)
-        Me.Location = New Point(Val(Public_Variables.Principal_x), Val(Public_Variables.principal_y))
+        Me.Location = New Point(Public_Variables.Principal_x, Public_Variables.principal_y)
         ' Must run after data_principal is filled, since the theme code is read from entry 1.
         choix_couleur()
 
@@ -93,7 +93,6 @@ Public Class Principal
             Fluxform.TextBox1.Text = "Flux" + Str(Public_Variables.j + 1)
             Public_Variables.Position_x = Me.Location.X
             Public_Variables.Position_y = Me.Location.Y
-            Dim X As Integer = UBound(listeForms)
             Dim S As Integer = UBound(listeForms) + 1
             ReDim Preserve listeForms(S)
             listeForms(S) = Fluxform 'ajoute le nouvel élément form à la liste

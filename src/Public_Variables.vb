@@ -24,8 +24,6 @@ Module Public_Variables
 	Public cpt_flux As Integer = 0
 	Public nom_fichier As String = "flux\flux.fic"
 
-	Public v_Taviable As String = ""
-
 	''' <summary>
 	''' Read once, when the module is first used, from the primary screen only; later resolution
 	''' changes are not picked up.
