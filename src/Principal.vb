@@ -331,9 +331,6 @@ Public Class Principal
             Me.MenuStrip1.BackColor = Color.Navy
             Me.PictureBox1.BackColor = Color.Navy
             Me.PictureBox2.BackColor = Color.Navy
-            Me.MenuStrip1.BackColor = Color.Navy
-            Me.PictureBox1.BackColor = Color.Navy
-            Me.PictureBox2.BackColor = Color.Navy
             Me.AjoutDeFluxToolStripMenuItem.BackColor = Color.RoyalBlue
             Me.ParamétresToolStripMenuItem1.BackColor = Color.RoyalBlue
             Me.AProposToolStripMenuItem.BackColor = Color.RoyalBlue
